@@ -231,6 +231,6 @@ Public Class Main
     ''' </summary>
     Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Me.TopMost = False
-        StartUp.Hide()
+        Splash.Hide()
     End Sub
 End Class
