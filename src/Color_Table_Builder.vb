@@ -279,10 +279,10 @@ Public Class Color_Table_Builder
                     Scale = 1
                 ElseIf Main.Unit.SelectedItem = "°/MI" Then ' °/km
 
-                    Scale = 1 * 0.621371
+                    Scale = 1 * 1.609344
                 ElseIf Main.Unit.SelectedItem = "°/NM" Then ' °/km
 
-                    Scale = 0.02953
+                    Scale = 1.852
                 End If
 
             ElseIf Main.Product.SelectedItem = "mslp" Then ' hPa/mb
@@ -291,7 +291,7 @@ Public Class Color_Table_Builder
                     Scale = 1
                 ElseIf Main.Unit.SelectedItem = "in/Hg" Then
 
-                    Scale = 3.28084
+                    Scale = 0.02953
                 End If
 
             ElseIf Main.Product.SelectedItem = "300h" Or Main.Product.SelectedItem = "500h" Or Main.Product.SelectedItem = "700h" Or Main.Product.SelectedItem = "850h" Or Main.Product.SelectedItem = "mllcl" Or Main.Product.SelectedItem = "mllfc" Then ' height
