@@ -63,25 +63,26 @@ Public Class BuilderTests
         Assert.Empty(Rows())
     End Sub
 
+    ''' <summary>
+    ''' Presses a Get from Cursor button with the cursor over a swatch, lets it sample once, then
+    ''' presses it again.
+    ''' </summary>
+    Private Sub SampleFrom(swatch As Panel, getFromCursor As Button, sampling As Timer)
+        SetColours(40, 50, 60, 10, 200, 30)
+        Pump(300)
+        Cursor.Position = swatch.PointToScreen(New Point(10, 10))
+        getFromCursor.PerformClick()
+        Pump(2500)
+        getFromCursor.PerformClick()
+        Assert.False(sampling.Enabled)
+    End Sub
+
     <Fact>
     Public Sub GetFromCursorSamplesTheScreenUntilPressedAgain()
         Builder.ColorTypes.SelectedItem = "Color"
-        SetColours(40, 50, 60, 10, 200, 30)
-        Pump(300)
-        Cursor.Position = Builder.RGBA2_preview.PointToScreen(New Point(10, 10))
-        Builder.RGBA_Cursor.PerformClick()
-        Pump(2500)
+        SampleFrom(Builder.RGBA2_preview, Builder.RGBA_Cursor, Builder.RGBA_timer)
         Assert.Equal({10D, 200D, 30D}, {Builder.R.Value, Builder.G.Value, Builder.B.Value})
-        Builder.RGBA_Cursor.PerformClick()
-        Assert.False(Builder.RGBA_timer.Enabled)
-
-        SetColours(40, 50, 60, 10, 200, 30)
-        Pump(300)
-        Cursor.Position = Builder.RGBA_preview.PointToScreen(New Point(10, 10))
-        Builder.RGBA2_Cursor.PerformClick()
-        Pump(2500)
+        SampleFrom(Builder.RGBA_preview, Builder.RGBA2_Cursor, Builder.RGBA2_timer)
         Assert.Equal({40D, 50D, 60D}, {Builder.R2.Value, Builder.G2.Value, Builder.B2.Value})
-        Builder.RGBA2_Cursor.PerformClick()
-        Assert.False(Builder.RGBA2_timer.Enabled)
     End Sub
 End Class
