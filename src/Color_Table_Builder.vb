@@ -160,11 +160,12 @@ Public Class Color_Table_Builder
     End Function
     Private Sub RGBA_timer_Tick(sender As Object, e As EventArgs) Handles RGBA_timer.Tick
         Try
-            Dim bitmap_ As Bitmap = MakeScreenShot()
             Dim c1 As New Color
             ' The cursor position is in screen coordinates, so a cursor on a monitor outside this
             ' bitmap throws and the color becomes 0 0 0.
-            c1 = bitmap_.GetPixel(System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
+            Using bitmap_ As Bitmap = MakeScreenShot()
+                c1 = bitmap_.GetPixel(System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
+            End Using
 
             R.Value = c1.R
             G.Value = c1.G
@@ -182,9 +183,10 @@ Public Class Color_Table_Builder
     Private Sub RGBA2_timer_Tick(sender As Object, e As EventArgs) Handles RGBA2_timer.Tick
         Try
 
-            Dim bitmap_ As Bitmap = MakeScreenShot()
             Dim c1 As New Color
-            c1 = bitmap_.GetPixel(System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
+            Using bitmap_ As Bitmap = MakeScreenShot()
+                c1 = bitmap_.GetPixel(System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
+            End Using
 
             R2.Value = c1.R
             G2.Value = c1.G
