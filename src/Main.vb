@@ -226,7 +226,7 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Hides the StartUp form only once this form has loaded, so one of the two is showing
+    ''' Hides the Splash form only once this form has loaded, so one of the two is showing
     ''' throughout.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
