@@ -21,7 +21,7 @@ Public Class Color_Table_Builder
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Add.Click
+    Private Sub Add_Click(sender As Object, e As EventArgs) Handles Add.Click
 
         Try
 
