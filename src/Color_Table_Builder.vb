@@ -263,10 +263,10 @@ Public Class Color_Table_Builder
                 If Main.Unit.SelectedItem = "KFT" Then ' kft
 
                     ' The data is in km, for example 12 km times 3.28084 gives 39.37 kft.
-                    Scale = 1 * 3.28084
+                    Scale = 3.28084
                 ElseIf Main.Unit.SelectedItem = "MI" Then ' km
 
-                    Scale = 1 * 0.621371
+                    Scale = 0.621371
                 ElseIf Main.Unit.SelectedItem = "KM" Then ' km
 
                     Scale = 1
@@ -281,7 +281,7 @@ Public Class Color_Table_Builder
                     Scale = 1
                 ElseIf Main.Unit.SelectedItem = "°/MI" Then ' °/km
 
-                    Scale = 1 * 1.609344
+                    Scale = 1.609344
                 ElseIf Main.Unit.SelectedItem = "°/NM" Then ' °/km
 
                     Scale = 1.852
