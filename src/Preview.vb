@@ -5,7 +5,7 @@ Public Class Preview
 
     Private Sub Publish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Publish.Click
         Dim SaveDialog As New SaveFileDialog()
-        Dim STrack As StreamWriter
+        Dim PalWriter As StreamWriter
         ' False keeps the byte-order mark out of the saved palette file.
         Dim utf8WithoutBom As New System.Text.UTF8Encoding(False)
 
@@ -15,10 +15,10 @@ Public Class Preview
 
         If SaveDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' False overwrites rather than appends, so the file holds only the text box contents.
-            STrack = New StreamWriter(SaveDialog.FileName, False, utf8WithoutBom) ' Overwrite selected file
+            PalWriter = New StreamWriter(SaveDialog.FileName, False, utf8WithoutBom) ' Overwrite selected file
 
-            STrack.Write(PalFile.Text()) ' Write data.
-            STrack.Close() ' Close file stream.
+            PalWriter.Write(PalFile.Text()) ' Write data.
+            PalWriter.Close() ' Close file stream.
         End If
     End Sub
 
